@@ -278,12 +278,12 @@ Partial Friend Class ValuesForm
 		Dim deltaM1T As Single
 		
 		If tbInput(I).Text = "" Then
-			tbInput(I).Text = Format(Limits(I, 0), "F")
+			tbInput(I).Text = Format(Limits(I, 0), "0.00####")
 		End If
 		
 		' The key filter still lets through text such as "1-2" or "e". IsNumeric rejects it
-		' before Val and CSng are used.
-		If Not IsNumeric(tbInput(I).Text) Or Val(tbInput(I).Text) < Limits(I, 1) Or Val(tbInput(I).Text) > Limits(I, 2) Then
+		' before CDbl and CSng are used.
+		If Not IsNumeric(tbInput(I).Text) OrElse CDbl(tbInput(I).Text) < Limits(I, 1) OrElse CDbl(tbInput(I).Text) > Limits(I, 2) Then
                Beep()
                tbInput(I).BackColor = Color.Yellow
                ' This lets the yellow background paint before the modal message box blocks the
@@ -293,7 +293,7 @@ Partial Friend Class ValuesForm
                tbInput(I).BackColor = Color.White
                ' A rejected entry is reset to the default in Limits(I, 0). Exit Sub then skips
                ' storing the value and recomputing the compaction figures.
-               tbInput(I).Text = Format(Limits(I, 0), "F")
+               tbInput(I).Text = Format(Limits(I, 0), "0.00####")
 
                tbInput(I).Focus()
                tbInput(I).SelectionStart = 0

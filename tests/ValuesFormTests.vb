@@ -133,6 +133,13 @@ Public Class ValuesFormTests
 			Assert.Equal("10.00", Dialog.tb22.Text)
 			Assert.Equal(10.0, UserVariable(22))
 		Next
+		
+		' A default below 0.005 is reset whole, so the box and the figures that divide by it stay valid.
+		Dialog.tb24.Text = "0.5"
+		Assert.Equal(1, MessageBoxesClosed(Sub() Press(Dialog.tb24, ControlChars.Tab)))
+		Assert.Equal("0.0015", Dialog.tb24.Text)
+		Assert.Equal(0, MessageBoxesClosed(Sub() Press(Dialog.tb24, ControlChars.Tab)))
+		Assert.Equal({"82.16", "65.64"}, {Dialog.Label32.Text, Dialog.Label33.Text})
 	End Sub
 	
 	<Fact>
@@ -142,6 +149,10 @@ Public Class ValuesFormTests
 		Press(Dialog.tb25, ControlChars.Tab)
 		Assert.Equal("1000.00", Dialog.tb25.Text)
 		Assert.Equal(1000.0, UserVariable(25))
+		
+		Dialog.tb2.Text = ""
+		Assert.Equal(0, MessageBoxesClosed(Sub() Press(Dialog.tb2, ControlChars.Tab)))
+		Assert.Equal("0.000500", Dialog.tb2.Text)
 	End Sub
 	
 	<Fact>
