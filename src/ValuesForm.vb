@@ -223,7 +223,7 @@ Partial Friend Class ValuesForm
 		
 	End Sub
 	
-	Private Sub tbinput_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tb0.Leave, tb1.Leave, tb2.Leave, tb3.Leave, tb4.Leave, tb5.Leave, tb6.Leave, tb7.Leave, tb8.Leave, tb9.Leave, tb10.Leave, tb11.Leave, tb12.Leave, tb13.Leave, tb14.Leave, tb15.Leave, tb16.Leave, tb17.Leave, tb18.Leave, tb19.Leave, tb20.Leave, tb21.Leave, tb22.Leave, tb23.Leave, tb24.Leave, tb25.Leave, tb26.Leave, tb27.Leave, tb28.Leave, tb29.Leave, tb30.Leave, tb31.Leave, tb32.Leave
+	Private Sub tbInput_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tb0.Leave, tb1.Leave, tb2.Leave, tb3.Leave, tb4.Leave, tb5.Leave, tb6.Leave, tb7.Leave, tb8.Leave, tb9.Leave, tb10.Leave, tb11.Leave, tb12.Leave, tb13.Leave, tb14.Leave, tb15.Leave, tb16.Leave, tb17.Leave, tb18.Leave, tb19.Leave, tb20.Leave, tb21.Leave, tb22.Leave, tb23.Leave, tb24.Leave, tb25.Leave, tb26.Leave, tb27.Leave, tb28.Leave, tb29.Leave, tb30.Leave, tb31.Leave, tb32.Leave
 		If Not FormLoadedFlag Then Exit Sub
 		
 		Dim I As Short
@@ -238,7 +238,7 @@ Partial Friend Class ValuesForm
 		
 	End Sub
 	
-	Private Sub tbinput_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tb0.KeyPress, tb1.KeyPress, tb2.KeyPress, tb3.KeyPress, tb4.KeyPress, tb5.KeyPress, tb6.KeyPress, tb7.KeyPress, tb8.KeyPress, tb9.KeyPress, tb10.KeyPress, tb11.KeyPress, tb12.KeyPress, tb13.KeyPress, tb14.KeyPress, tb15.KeyPress, tb16.KeyPress, tb17.KeyPress, tb18.KeyPress, tb19.KeyPress, tb20.KeyPress, tb21.KeyPress, tb22.KeyPress, tb23.KeyPress, tb24.KeyPress, tb25.KeyPress, tb26.KeyPress, tb27.KeyPress, tb28.KeyPress, tb29.KeyPress, tb30.KeyPress, tb31.KeyPress, tb32.KeyPress
+	Private Sub tbInput_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tb0.KeyPress, tb1.KeyPress, tb2.KeyPress, tb3.KeyPress, tb4.KeyPress, tb5.KeyPress, tb6.KeyPress, tb7.KeyPress, tb8.KeyPress, tb9.KeyPress, tb10.KeyPress, tb11.KeyPress, tb12.KeyPress, tb13.KeyPress, tb14.KeyPress, tb15.KeyPress, tb16.KeyPress, tb17.KeyPress, tb18.KeyPress, tb19.KeyPress, tb20.KeyPress, tb21.KeyPress, tb22.KeyPress, tb23.KeyPress, tb24.KeyPress, tb25.KeyPress, tb26.KeyPress, tb27.KeyPress, tb28.KeyPress, tb29.KeyPress, tb30.KeyPress, tb31.KeyPress, tb32.KeyPress
 		If Not FormLoadedFlag Then Exit Sub
 		
 		Dim OkKeys As String
@@ -261,7 +261,7 @@ Partial Friend Class ValuesForm
 		
 	End Sub
 	
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click, Command1.Click, Command2.Click, Command3.Click
+	Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click, Command1.Click, Command2.Click, Command3.Click
 		MainForm.SaveData()
 		' With this flag set, the next Load fills the boxes from UserVariable.
 		DataLoadedFlag = True
@@ -301,13 +301,13 @@ Partial Friend Class ValuesForm
                Exit Sub
            Else
 
-               Dim XX As Single
+               Dim DisplayValue As Single
 
                ReturnPressed = True
 
-               XX = CSng(tbInput(I).Text)
+               DisplayValue = CSng(tbInput(I).Text)
                ' UserVariable gets the full double from the text. Only the displayed text goes
-               ' through the Single XX.
+               ' through the Single DisplayValue.
                UserVariable(I) = CDbl(tbInput(I).Text)
 
 
@@ -315,13 +315,13 @@ Partial Friend Class ValuesForm
                ' 24, 28 and 29 with six decimals; 31 and 32 as integers; all others Fixed. Load
                ' uses the same table.
                If I = 23 Or I = 30 Then
-                   tbInput(I).Text = Format(XX, "Scientific")
+                   tbInput(I).Text = Format(DisplayValue, "Scientific")
                ElseIf I < 5 Or I = 24 Or (I > 27 And I < 31) Then
-                   tbInput(I).Text = Format(XX, "0.000000")
+                   tbInput(I).Text = Format(DisplayValue, "0.000000")
                ElseIf I = 31 Or I = 32 Then
-                   tbInput(I).Text = CInt(XX)
+                   tbInput(I).Text = CInt(DisplayValue)
                Else
-                   tbInput(I).Text = Format(XX, "Fixed")
+                   tbInput(I).Text = Format(DisplayValue, "Fixed")
                End If
 
                If Key = Chr(13) And ReturnPressed = True Then
