@@ -204,7 +204,7 @@ Partial Friend Class ValuesForm
            ' Every box is run through CheckInput with Tab, so UserVariable and the compaction
            ' labels match the boxes, and focus does not move.
            For I = 0 To 32
-               CheckInput(I, Chr(9))
+               CheckInput(I, vbTab)
            Next I
 
        End Sub
@@ -249,7 +249,7 @@ Partial Friend Class ValuesForm
 		For I = 0 To 32
 			If sender.Equals(tbInput(I)) Then
 				' Enter and Tab validate the box. Any other key not in OkKeys is discarded.
-				If e.KeyChar = Chr(13) Or e.KeyChar = Chr(9) Then
+				If e.KeyChar = vbCr Or e.KeyChar = vbTab Then
 					CheckInput(I, e.KeyChar)
 					Exit For
 				ElseIf OkKeys.IndexOf(e.KeyChar) = -1 Then 
@@ -272,8 +272,6 @@ Partial Friend Class ValuesForm
 		
 		' Errors are only trapped when Eflag is set. Otherwise they propagate to the caller.
 		If Eflag Then On Error GoTo LocalErr
-		
-		Dim ReturnPressed As Boolean
 		
 		Dim deltaM1T As Single
 		
@@ -303,8 +301,6 @@ Partial Friend Class ValuesForm
 
                Dim DisplayValue As Single
 
-               ReturnPressed = True
-
                DisplayValue = CSng(tbInput(I).Text)
                ' UserVariable gets the full double from the text. Only the displayed text goes
                ' through the Single DisplayValue.
@@ -324,7 +320,7 @@ Partial Friend Class ValuesForm
                    tbInput(I).Text = Format(DisplayValue, "Fixed")
                End If
 
-               If Key = Chr(13) And ReturnPressed = True Then
+               If Key = vbCr Then
 
                    ' Enter wraps from the last box back to box 0.
                    If I = 32 Then
